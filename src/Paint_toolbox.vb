@@ -8,7 +8,7 @@ Public Class Paint_Toolbox
     ''' <summary>
     ''' status is True while the canvas is open. position flips on each click of btn_position.
     ''' </summary>
-    Dim status As Boolean = False, position As Boolean = True
+    Dim status As Boolean = False, position As Boolean = False
     ''' <summary>
     ''' One bitmap, sized to the primary screen when the form is created, is reused for every
     ''' capture. bg_tmp draws into it in place, so a later resolution change is not picked up.

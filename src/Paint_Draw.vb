@@ -1,0 +1,55 @@
+''' <summary>
+''' The full-screen canvas. Strokes are drawn on the PictureBox as shown (its own Graphics), not
+''' into the image, so a repaint (the toolbar's 清除) wipes them and leaves the background.
+''' </summary>
+Public Class Paint_Draw
+
+    ''' <summary>
+    ''' Where the left button went down; for a curve, the end of the last segment drawn.
+    ''' </summary>
+    Dim start As Point
+
+    Private Sub Paint_Draw_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Location = New Point(0, 0)
+        Me.Size = New Size(My.Computer.Screen.Bounds.Width, My.Computer.Screen.Bounds.Height)
+    End Sub
+
+    ''' <summary>
+    ''' A pen in the toolbar's colour and width, read at the moment of drawing.
+    ''' </summary>
+    Private Function NewPen() As Pen
+        NewPen = New Pen(Paint_Toolbox.btn_penColor.BackColor, Paint_Toolbox.btn_penWidth.Value)
+        NewPen.StartCap = Drawing2D.LineCap.Round
+        NewPen.EndCap = Drawing2D.LineCap.Round
+    End Function
+
+    Private Sub draw_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles draw.MouseDown
+        start = e.Location
+    End Sub
+
+    Private Sub draw_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles draw.MouseMove
+        If e.Button = MouseButtons.Left And Paint_Toolbox.drawMode = 1 Then
+            draw.CreateGraphics.DrawLine(NewPen, start, e.Location)
+            start = e.Location
+        End If
+    End Sub
+
+    Private Sub draw_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles draw.MouseUp
+        If e.Button <> MouseButtons.Left Then Exit Sub
+        Dim g As Graphics = draw.CreateGraphics
+        ' The rectangle spanned by the press and release points, whichever way the drag went.
+        Dim rect As New Rectangle(Math.Min(start.X, e.X), Math.Min(start.Y, e.Y), Math.Abs(e.X - start.X), Math.Abs(e.Y - start.Y))
+        Select Case Paint_Toolbox.drawMode
+            Case 2
+                g.DrawLine(NewPen, start, e.Location)
+            Case 3
+                g.DrawRectangle(NewPen, rect)
+            Case 4
+                g.FillRectangle(New SolidBrush(Paint_Toolbox.btn_penColor.BackColor), rect)
+            Case 5
+                g.DrawEllipse(NewPen, rect)
+            Case 6
+                g.FillEllipse(New SolidBrush(Paint_Toolbox.btn_penColor.BackColor), rect)
+        End Select
+    End Sub
+End Class
