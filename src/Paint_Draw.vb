@@ -14,6 +14,11 @@ Public Class Paint_Draw
         Me.Size = New Size(My.Computer.Screen.Bounds.Width, My.Computer.Screen.Bounds.Height)
     End Sub
 
+    Private Sub Paint_Draw_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+        ' The canvas lies under the toolbar (Mono drops the toolbar's TopMost once it is hidden).
+        Paint_Toolbox.BringToFront()
+    End Sub
+
     ''' <summary>
     ''' A pen in the toolbar's colour and width, read at the moment of drawing.
     ''' </summary>

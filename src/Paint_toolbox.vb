@@ -50,8 +50,10 @@ Public Class Paint_Toolbox
             status = False
         ElseIf status = False Then              ' 若視窗未開啟，則開啟視窗
             ' The toolbar is hidden during the capture so it does not appear in the saved
-            ' background. Visible is restored only after CopyFromScreen returns.
+            ' background. The screen beneath is given time to repaint first, and Visible is restored
+            ' only after CopyFromScreen returns.
             Me.Visible = False
+            Application.DoEvents() : Threading.Thread.Sleep(100) : Application.DoEvents()
             Me.AutoScroll = True
             bg_tmp.CopyFromScreen(New Point(0, 0), New Point(0, 0), New Point(My.Computer.Screen.Bounds.Width, My.Computer.Screen.Bounds.Height))          ' save bg
             Me.Visible = True
@@ -247,8 +249,10 @@ Public Class Paint_Toolbox
         Dim loc As Size = New Point(My.Computer.Screen.Bounds.Width, My.Computer.Screen.Bounds.Height)
         Dim bg_screen_tmp As Graphics = Graphics.FromImage(bg_screen)
 
-        ' Hidden so the saved image includes the canvas but not the toolbar.
+        ' Hidden, and the canvas given time to repaint, so the saved image includes the canvas but
+        ' not the toolbar.
         Me.Visible = False
+        Application.DoEvents() : Threading.Thread.Sleep(100) : Application.DoEvents()
         bg_screen_tmp.CopyFromScreen(New Point(0, 0), New Point(0, 0), New Point(My.Computer.Screen.Bounds.Width, My.Computer.Screen.Bounds.Height))          ' save screen
         Me.Visible = True
 
