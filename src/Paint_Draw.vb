@@ -14,8 +14,9 @@ Public Class Paint_Draw
         Me.Size = New Size(My.Computer.Screen.Bounds.Width, My.Computer.Screen.Bounds.Height)
     End Sub
 
-    Private Sub Paint_Draw_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
-        ' The canvas lies under the toolbar (Mono drops the toolbar's TopMost once it is hidden).
+    Private Sub Paint_Draw_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated, MyBase.Shown
+        ' The canvas stays under the toolbar when shown or clicked: Mono loses the toolbar's TopMost
+        ' once the toolbar has been hidden for a capture.
         Paint_Toolbox.BringToFront()
     End Sub
 
