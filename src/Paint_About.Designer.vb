@@ -33,7 +33,6 @@ Partial Class Paint_About
         '
         'btn_ok
         '
-        Me.btn_ok.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.btn_ok.Location = New System.Drawing.Point(75, 65)
         Me.btn_ok.Name = "btn_ok"
         Me.btn_ok.Size = New System.Drawing.Size(75, 25)
