@@ -43,19 +43,20 @@ Public Class Paint_Draw
     Private Sub draw_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles draw.MouseUp
         If e.Button <> MouseButtons.Left Then Exit Sub
         Dim g As Graphics = draw.CreateGraphics
+        Dim pen As Pen = NewPen
         ' The rectangle spanned by the press and release points, whichever way the drag went.
         Dim rect As New Rectangle(Math.Min(start.X, e.X), Math.Min(start.Y, e.Y), Math.Abs(e.X - start.X), Math.Abs(e.Y - start.Y))
         Select Case Paint_Toolbox.drawMode
             Case 2
-                g.DrawLine(NewPen, start, e.Location)
+                g.DrawLine(pen, start, e.Location)
             Case 3
-                g.DrawRectangle(NewPen, rect)
+                g.DrawRectangle(pen, rect)
             Case 4
-                g.FillRectangle(New SolidBrush(Paint_Toolbox.btn_penColor.BackColor), rect)
+                g.FillRectangle(New SolidBrush(pen.Color), rect)
             Case 5
-                g.DrawEllipse(NewPen, rect)
+                g.DrawEllipse(pen, rect)
             Case 6
-                g.FillEllipse(New SolidBrush(Paint_Toolbox.btn_penColor.BackColor), rect)
+                g.FillEllipse(New SolidBrush(pen.Color), rect)
         End Select
     End Sub
 End Class

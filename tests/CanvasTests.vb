@@ -12,7 +12,7 @@ Public Class CanvasTests
         Toolbox.Show()
         Toolbox.btn_penColor.BackColor = Color.Blue
         Toolbox.btn_penWidth.Value = 9
-        Press({Toolbox.btn_curve, Toolbox.btn_line, Toolbox.btn_squareNoFill, Toolbox.btn_squareFill, Toolbox.btn_circleNoFill, Toolbox.btn_circleFill}(tool - 1))
+        Press(Tools(tool - 1))
         Press(Toolbox.btn_switch)
         Return Canvas
     End Function

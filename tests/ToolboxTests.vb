@@ -50,11 +50,10 @@ Public Class ToolboxTests
     <Fact>
     Public Sub ChooseTool_SetsDrawModeAndMarksOnlyThatButton()
         Toolbox.Show()
-        Dim tools As PictureBox() = {Toolbox.btn_curve, Toolbox.btn_line, Toolbox.btn_squareNoFill, Toolbox.btn_squareFill, Toolbox.btn_circleNoFill, Toolbox.btn_circleFill}
-        For Each chosen As PictureBox In tools.Reverse
+        For Each chosen As PictureBox In Tools.Reverse
             Press(chosen)
-            Assert.Equal(Array.IndexOf(tools, chosen) + 1, Toolbox.drawMode)
-            For Each tool As PictureBox In tools
+            Assert.Equal(Array.IndexOf(Tools, chosen) + 1, Toolbox.drawMode)
+            For Each tool As PictureBox In Tools
                 Assert.Equal(If(tool Is chosen, Color.FromArgb(230, 230, 230), Color.White).ToArgb, tool.BackColor.ToArgb)
                 Assert.Equal(If(tool Is chosen, BorderStyle.Fixed3D, BorderStyle.FixedSingle), tool.BorderStyle)
             Next

@@ -20,6 +20,13 @@ Public MustInherit Class FormsTest
         End Get
     End Property
 
+    ''' <summary>The six tool buttons, in the order of their drawMode 1 to 6.</summary>
+    Protected ReadOnly Property Tools As PictureBox()
+        Get
+            Return {Toolbox.btn_curve, Toolbox.btn_line, Toolbox.btn_squareNoFill, Toolbox.btn_squareFill, Toolbox.btn_circleNoFill, Toolbox.btn_circleFill}
+        End Get
+    End Property
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Global.Paint_3.My.Forms.Paint_About = Nothing
         Global.Paint_3.My.Forms.Paint_Draw = Nothing
