@@ -236,13 +236,24 @@ Public Class Paint_Toolbox
     End Sub
 
     Private Sub btn_saveBg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_saveBg.Click
-        ' Cleared so the dialog does not offer the previous file name. Image.Save(path) does not
-        ' pick its encoding from the extension.
+        ' Cleared so the dialog does not offer the previous file name. The encoding follows the
+        ' extension.
         SaveFileDialog1.FileName = Nothing
         If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
-            bg.Save(SaveFileDialog1.FileName)
+            bg.Save(SaveFileDialog1.FileName, FileFormat(SaveFileDialog1.FileName))
         End If
     End Sub
+
+    Private Function FileFormat(ByVal fileName As String) As Imaging.ImageFormat
+        ' Image.Save(path) alone writes PNG whatever the extension; PNG stays for unknown ones.
+        Select Case IO.Path.GetExtension(fileName).ToLower()
+            Case ".bmp" : Return Imaging.ImageFormat.Bmp
+            Case ".jpg", ".jpeg" : Return Imaging.ImageFormat.Jpeg
+            Case ".gif" : Return Imaging.ImageFormat.Gif
+            Case ".tif", ".tiff" : Return Imaging.ImageFormat.Tiff
+            Case Else : Return Imaging.ImageFormat.Png
+        End Select
+    End Function
 
     Private Sub btn_saveScreen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_saveScreen.Click
         Dim bg_screen As New Bitmap(My.Computer.Screen.Bounds.Width, My.Computer.Screen.Bounds.Height)
@@ -254,12 +265,14 @@ Public Class Paint_Toolbox
         Me.Visible = False
         Application.DoEvents() : Threading.Thread.Sleep(100) : Application.DoEvents()
         bg_screen_tmp.CopyFromScreen(New Point(0, 0), New Point(0, 0), New Point(My.Computer.Screen.Bounds.Width, My.Computer.Screen.Bounds.Height))          ' save screen
+        bg_screen_tmp.Dispose()
         Me.Visible = True
 
         SaveFileDialog1.FileName = Nothing
         If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
-            bg_screen.Save(SaveFileDialog1.FileName)
+            bg_screen.Save(SaveFileDialog1.FileName, FileFormat(SaveFileDialog1.FileName))
         End If
+        bg_screen.Dispose()
     End Sub
 
     Private Sub btn_openBg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_openBg.Click
