@@ -35,28 +35,30 @@ Public Class Paint_Draw
 
     Private Sub draw_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles draw.MouseMove
         If e.Button = MouseButtons.Left And Paint_Toolbox.drawMode = 1 Then
-            draw.CreateGraphics.DrawLine(NewPen, start, e.Location)
+            Using g As Graphics = draw.CreateGraphics, pen As Pen = NewPen()
+                g.DrawLine(pen, start, e.Location)
+            End Using
             start = e.Location
         End If
     End Sub
 
     Private Sub draw_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles draw.MouseUp
         If e.Button <> MouseButtons.Left Then Exit Sub
-        Dim g As Graphics = draw.CreateGraphics
-        Dim pen As Pen = NewPen
         ' The rectangle spanned by the press and release points, whichever way the drag went.
         Dim rect As New Rectangle(Math.Min(start.X, e.X), Math.Min(start.Y, e.Y), Math.Abs(e.X - start.X), Math.Abs(e.Y - start.Y))
-        Select Case Paint_Toolbox.drawMode
-            Case 2
-                g.DrawLine(pen, start, e.Location)
-            Case 3
-                g.DrawRectangle(pen, rect)
-            Case 4
-                g.FillRectangle(New SolidBrush(pen.Color), rect)
-            Case 5
-                g.DrawEllipse(pen, rect)
-            Case 6
-                g.FillEllipse(New SolidBrush(pen.Color), rect)
-        End Select
+        Using g As Graphics = draw.CreateGraphics, pen As Pen = NewPen(), brush As New SolidBrush(pen.Color)
+            Select Case Paint_Toolbox.drawMode
+                Case 2
+                    g.DrawLine(pen, start, e.Location)
+                Case 3
+                    g.DrawRectangle(pen, rect)
+                Case 4
+                    g.FillRectangle(brush, rect)
+                Case 5
+                    g.DrawEllipse(pen, rect)
+                Case 6
+                    g.FillEllipse(brush, rect)
+            End Select
+        End Using
     End Sub
 End Class
