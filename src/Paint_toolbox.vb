@@ -72,7 +72,7 @@ Public Class Paint_Toolbox
     ''' border, and every other tool returns to white FixedSingle. A new tool must be added to every
     ''' handler.
     ''' </summary>
-    Private Sub btn_curve_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_curve.Click, btn_curve.Click
+    Private Sub btn_curve_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_curve.Click
         '改變按鈕顏色及設定按鈕的值
         drawMode = 1
         Me.btn_curve.BackColor = Color.FromArgb(230, 230, 230)
@@ -208,7 +208,7 @@ Public Class Paint_Toolbox
         Paint_Draw.draw.Image = bg
     End Sub
 
-    Private Sub btn_position_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_position.Click
+    Private Sub btn_position_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_position.Click
         If position Then
             btn_position.Text = "▼"
             Me.Location = New Point(0, 0)
