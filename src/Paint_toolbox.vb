@@ -24,7 +24,7 @@ Public Class Paint_Toolbox
 
     Private Sub Paint_Toolbox_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' A width of 30 leaves only the switch and position buttons visible.
-        Me.Size = New Point(30, 70)     '設定主程式及按鈕的位置
+        Me.Size = New Size(30, 70)     '設定主程式及按鈕的位置
         ' The clock is pinned to the right edge. On a 1920-wide screen, time sits at 1830 and
         ' time_sec at 1890, so it is only visible once the form is widened to screen width.
         Me.time.Location = New Point(My.Computer.Screen.Bounds.Width - 90, 19)
@@ -41,7 +41,7 @@ Public Class Paint_Toolbox
         Paint_Draw.draw.Image = bg              'set start bg
         If status Then              '若視窗已開啟，則關閉視窗及清除畫面
             Me.AutoScroll = False
-            Me.Size = New Point(30, 55)         '主程式最小化
+            Me.Size = New Size(30, 55)         '主程式最小化
             ' With TransparencyKey White, the white form background shows through while collapsed.
             Me.TransparencyKey = Color.White
             Me.btn_switch.BorderStyle = BorderStyle.FixedSingle
@@ -55,10 +55,10 @@ Public Class Paint_Toolbox
             Me.Visible = False
             Application.DoEvents() : Threading.Thread.Sleep(100) : Application.DoEvents()
             Me.AutoScroll = True
-            bg_tmp.CopyFromScreen(New Point(0, 0), New Point(0, 0), New Point(My.Computer.Screen.Bounds.Width, My.Computer.Screen.Bounds.Height))          ' save bg
+            bg_tmp.CopyFromScreen(New Point(0, 0), New Point(0, 0), New Size(My.Computer.Screen.Bounds.Width, My.Computer.Screen.Bounds.Height))          ' save bg
             Me.Visible = True
             Me.Cursor = cur                     ' set cursor to a pen
-            Me.Size = New Point(My.Computer.Screen.Bounds.Width, 70)             '主程式最大化
+            Me.Size = New Size(My.Computer.Screen.Bounds.Width, 70)             '主程式最大化
             ' Clearing the key makes the full-width white strip opaque while drawing.
             Me.TransparencyKey = Nothing
             Me.btn_switch.BorderStyle = BorderStyle.Fixed3D
@@ -257,14 +257,13 @@ Public Class Paint_Toolbox
 
     Private Sub btn_saveScreen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_saveScreen.Click
         Dim bg_screen As New Bitmap(My.Computer.Screen.Bounds.Width, My.Computer.Screen.Bounds.Height)
-        Dim loc As Size = New Point(My.Computer.Screen.Bounds.Width, My.Computer.Screen.Bounds.Height)
         Dim bg_screen_tmp As Graphics = Graphics.FromImage(bg_screen)
 
         ' Hidden, and the canvas given time to repaint, so the saved image includes the canvas but
         ' not the toolbar.
         Me.Visible = False
         Application.DoEvents() : Threading.Thread.Sleep(100) : Application.DoEvents()
-        bg_screen_tmp.CopyFromScreen(New Point(0, 0), New Point(0, 0), New Point(My.Computer.Screen.Bounds.Width, My.Computer.Screen.Bounds.Height))          ' save screen
+        bg_screen_tmp.CopyFromScreen(New Point(0, 0), New Point(0, 0), New Size(My.Computer.Screen.Bounds.Width, My.Computer.Screen.Bounds.Height))          ' save screen
         bg_screen_tmp.Dispose()
         Me.Visible = True
 
