@@ -77,15 +77,15 @@ Public Class Paint_Toolbox
         drawMode = 1
         Me.btn_curve.BackColor = Color.FromArgb(230, 230, 230)
         Me.btn_curve.BorderStyle = BorderStyle.Fixed3D
-        Me.btn_line.BackColor = Color.FromArgb(255, 255, 255)
+        Me.btn_line.BackColor = Color.White
         Me.btn_line.BorderStyle = BorderStyle.FixedSingle
-        Me.btn_squareNoFill.BackColor = Color.FromArgb(255, 255, 255)
+        Me.btn_squareNoFill.BackColor = Color.White
         Me.btn_squareNoFill.BorderStyle = BorderStyle.FixedSingle
-        Me.btn_squareFill.BackColor = Color.FromArgb(255, 255, 255)
+        Me.btn_squareFill.BackColor = Color.White
         Me.btn_squareFill.BorderStyle = BorderStyle.FixedSingle
-        Me.btn_circleNoFill.BackColor = Color.FromArgb(255, 255, 255)
+        Me.btn_circleNoFill.BackColor = Color.White
         Me.btn_circleNoFill.BorderStyle = BorderStyle.FixedSingle
-        Me.btn_circleFill.BackColor = Color.FromArgb(255, 255, 255)
+        Me.btn_circleFill.BackColor = Color.White
         Me.btn_circleFill.BorderStyle = BorderStyle.FixedSingle
     End Sub
 
@@ -94,15 +94,15 @@ Public Class Paint_Toolbox
         drawMode = 2
         Me.btn_line.BackColor = Color.FromArgb(230, 230, 230)
         Me.btn_line.BorderStyle = BorderStyle.Fixed3D
-        Me.btn_curve.BackColor = Color.FromArgb(255, 255, 255)
+        Me.btn_curve.BackColor = Color.White
         Me.btn_curve.BorderStyle = BorderStyle.FixedSingle
-        Me.btn_squareNoFill.BackColor = Color.FromArgb(255, 255, 255)
+        Me.btn_squareNoFill.BackColor = Color.White
         Me.btn_squareNoFill.BorderStyle = BorderStyle.FixedSingle
-        Me.btn_squareFill.BackColor = Color.FromArgb(255, 255, 255)
+        Me.btn_squareFill.BackColor = Color.White
         Me.btn_squareFill.BorderStyle = BorderStyle.FixedSingle
-        Me.btn_circleNoFill.BackColor = Color.FromArgb(255, 255, 255)
+        Me.btn_circleNoFill.BackColor = Color.White
         Me.btn_circleNoFill.BorderStyle = BorderStyle.FixedSingle
-        Me.btn_circleFill.BackColor = Color.FromArgb(255, 255, 255)
+        Me.btn_circleFill.BackColor = Color.White
         Me.btn_circleFill.BorderStyle = BorderStyle.FixedSingle
     End Sub
 
@@ -111,15 +111,15 @@ Public Class Paint_Toolbox
         drawMode = 3
         Me.btn_squareNoFill.BackColor = Color.FromArgb(230, 230, 230)
         Me.btn_squareNoFill.BorderStyle = BorderStyle.Fixed3D
-        Me.btn_curve.BackColor = Color.FromArgb(255, 255, 255)
+        Me.btn_curve.BackColor = Color.White
         Me.btn_curve.BorderStyle = BorderStyle.FixedSingle
-        Me.btn_line.BackColor = Color.FromArgb(255, 255, 255)
+        Me.btn_line.BackColor = Color.White
         Me.btn_line.BorderStyle = BorderStyle.FixedSingle
-        Me.btn_squareFill.BackColor = Color.FromArgb(255, 255, 255)
+        Me.btn_squareFill.BackColor = Color.White
         Me.btn_squareFill.BorderStyle = BorderStyle.FixedSingle
-        Me.btn_circleNoFill.BackColor = Color.FromArgb(255, 255, 255)
+        Me.btn_circleNoFill.BackColor = Color.White
         Me.btn_circleNoFill.BorderStyle = BorderStyle.FixedSingle
-        Me.btn_circleFill.BackColor = Color.FromArgb(255, 255, 255)
+        Me.btn_circleFill.BackColor = Color.White
         Me.btn_circleFill.BorderStyle = BorderStyle.FixedSingle
     End Sub
 
@@ -128,15 +128,15 @@ Public Class Paint_Toolbox
         drawMode = 4
         Me.btn_squareFill.BackColor = Color.FromArgb(230, 230, 230)
         Me.btn_squareFill.BorderStyle = BorderStyle.Fixed3D
-        Me.btn_curve.BackColor = Color.FromArgb(255, 255, 255)
+        Me.btn_curve.BackColor = Color.White
         Me.btn_curve.BorderStyle = BorderStyle.FixedSingle
-        Me.btn_line.BackColor = Color.FromArgb(255, 255, 255)
+        Me.btn_line.BackColor = Color.White
         Me.btn_line.BorderStyle = BorderStyle.FixedSingle
-        Me.btn_squareNoFill.BackColor = Color.FromArgb(255, 255, 255)
+        Me.btn_squareNoFill.BackColor = Color.White
         Me.btn_squareNoFill.BorderStyle = BorderStyle.FixedSingle
-        Me.btn_circleNoFill.BackColor = Color.FromArgb(255, 255, 255)
+        Me.btn_circleNoFill.BackColor = Color.White
         Me.btn_circleNoFill.BorderStyle = BorderStyle.FixedSingle
-        Me.btn_circleFill.BackColor = Color.FromArgb(255, 255, 255)
+        Me.btn_circleFill.BackColor = Color.White
         Me.btn_circleFill.BorderStyle = BorderStyle.FixedSingle
     End Sub
 
@@ -145,15 +145,15 @@ Public Class Paint_Toolbox
         drawMode = 5
         Me.btn_circleNoFill.BackColor = Color.FromArgb(230, 230, 230)
         Me.btn_circleNoFill.BorderStyle = BorderStyle.Fixed3D
-        Me.btn_curve.BackColor = Color.FromArgb(255, 255, 255)
+        Me.btn_curve.BackColor = Color.White
         Me.btn_curve.BorderStyle = BorderStyle.FixedSingle
-        Me.btn_line.BackColor = Color.FromArgb(255, 255, 255)
+        Me.btn_line.BackColor = Color.White
         Me.btn_line.BorderStyle = BorderStyle.FixedSingle
-        Me.btn_squareNoFill.BackColor = Color.FromArgb(255, 255, 255)
+        Me.btn_squareNoFill.BackColor = Color.White
         Me.btn_squareNoFill.BorderStyle = BorderStyle.FixedSingle
-        Me.btn_squareFill.BackColor = Color.FromArgb(255, 255, 255)
+        Me.btn_squareFill.BackColor = Color.White
         Me.btn_squareFill.BorderStyle = BorderStyle.FixedSingle
-        Me.btn_circleFill.BackColor = Color.FromArgb(255, 255, 255)
+        Me.btn_circleFill.BackColor = Color.White
         Me.btn_circleFill.BorderStyle = BorderStyle.FixedSingle
     End Sub
 
@@ -162,15 +162,15 @@ Public Class Paint_Toolbox
         drawMode = 6
         Me.btn_circleFill.BackColor = Color.FromArgb(230, 230, 230)
         Me.btn_circleFill.BorderStyle = BorderStyle.Fixed3D
-        Me.btn_curve.BackColor = Color.FromArgb(255, 255, 255)
+        Me.btn_curve.BackColor = Color.White
         Me.btn_curve.BorderStyle = BorderStyle.FixedSingle
-        Me.btn_line.BackColor = Color.FromArgb(255, 255, 255)
+        Me.btn_line.BackColor = Color.White
         Me.btn_line.BorderStyle = BorderStyle.FixedSingle
-        Me.btn_squareNoFill.BackColor = Color.FromArgb(255, 255, 255)
+        Me.btn_squareNoFill.BackColor = Color.White
         Me.btn_squareNoFill.BorderStyle = BorderStyle.FixedSingle
-        Me.btn_squareFill.BackColor = Color.FromArgb(255, 255, 255)
+        Me.btn_squareFill.BackColor = Color.White
         Me.btn_squareFill.BorderStyle = BorderStyle.FixedSingle
-        Me.btn_circleNoFill.BackColor = Color.FromArgb(255, 255, 255)
+        Me.btn_circleNoFill.BackColor = Color.White
         Me.btn_circleNoFill.BorderStyle = BorderStyle.FixedSingle
     End Sub
 
